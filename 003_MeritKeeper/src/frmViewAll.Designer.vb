@@ -1,0 +1,115 @@
+Partial Class frmViewAll
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    Friend WithEvents colDate As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colMeritID As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colReason As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lblTotalMerits As System.Windows.Forms.Label
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents lvwMerits As System.Windows.Forms.ListView
+    Friend WithEvents colMerits As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lblTotal As System.Windows.Forms.Label
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.btnClose = New System.Windows.Forms.Button
+        Me.lvwMerits = New System.Windows.Forms.ListView
+        Me.colMeritID = New System.Windows.Forms.ColumnHeader
+        Me.colDate = New System.Windows.Forms.ColumnHeader
+        Me.colReason = New System.Windows.Forms.ColumnHeader
+        Me.colMerits = New System.Windows.Forms.ColumnHeader
+        Me.lblTotal = New System.Windows.Forms.Label
+        Me.lblTotalMerits = New System.Windows.Forms.Label
+        Me.SuspendLayout()
+        '
+        'btnClose
+        '
+        Me.btnClose.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.btnClose.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.btnClose.Location = New System.Drawing.Point(290, 272)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(64, 24)
+        Me.btnClose.TabIndex = 1
+        Me.btnClose.Text = "Close"
+        '
+        'lvwMerits
+        '
+        Me.lvwMerits.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.colMeritID, Me.colDate, Me.colReason, Me.colMerits})
+        Me.lvwMerits.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lvwMerits.Location = New System.Drawing.Point(14, 16)
+        Me.lvwMerits.Name = "lvwMerits"
+        Me.lvwMerits.Size = New System.Drawing.Size(340, 244)
+        Me.lvwMerits.TabIndex = 4
+        Me.lvwMerits.View = System.Windows.Forms.View.Details
+        '
+        'colMeritID
+        '
+        Me.colMeritID.Text = "ID"
+        Me.colMeritID.Width = 0
+        '
+        'colDate
+        '
+        Me.colDate.Text = "Date"
+        '
+        'colReason
+        '
+        Me.colReason.Text = "Reason"
+        Me.colReason.Width = 195
+        '
+        'colMerits
+        '
+        Me.colMerits.Text = "Merits"
+        Me.colMerits.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblTotal
+        '
+        Me.lblTotal.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTotal.Location = New System.Drawing.Point(12, 272)
+        Me.lblTotal.Name = "lblTotal"
+        Me.lblTotal.Size = New System.Drawing.Size(88, 23)
+        Me.lblTotal.TabIndex = 5
+        Me.lblTotal.Text = "Total Merits:"
+        Me.lblTotal.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lblTotalMerits
+        '
+        Me.lblTotalMerits.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTotalMerits.Location = New System.Drawing.Point(90, 272)
+        Me.lblTotalMerits.Name = "lblTotalMerits"
+        Me.lblTotalMerits.Size = New System.Drawing.Size(70, 23)
+        Me.lblTotalMerits.TabIndex = 5
+        Me.lblTotalMerits.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'frmViewAll
+        '
+        Me.AcceptButton = Me.btnClose
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(368, 306)
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblTotalMerits, Me.lblTotal, Me.lvwMerits, Me.btnClose})
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmViewAll"
+        Me.ShowInTaskbar = False
+        Me.SizeGripStyle = System.Windows.Forms.SizeGripStyle.Hide
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "View All Merits"
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class
