@@ -5,6 +5,8 @@ namespace CustomFolderBrowser
 {
     public partial class CustomFolderBrowserDialog : FolderNameEditor
     {
+        private FolderBrowser Browser;
+
         #region Constructor
         /// <summary>
         /// Derives from FolderNameEditor only to reach its nested FolderBrowser and related enums,
