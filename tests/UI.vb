@@ -38,7 +38,8 @@ Public Module UI
         If top Is Nothing Then Return
         Dim message = top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         Seen.Add(top.GetType().Name & ": " & top.Text & If(message Is Nothing, "", ": " & CStr(message.GetValue(top))))
-        Steps.Dequeue()(top)
+        ' Run after this tick returns, so the timer keeps ticking while the step opens further dialogs.
+        top.BeginInvoke(Steps.Dequeue(), top)
     End Sub
 
     ''' <summary>Works the form as its own type.</summary>

@@ -6,6 +6,7 @@ Friend Module RRWizard
     Friend Enum ReportType
         ErrorReport
         Suggestion
+        Registration
     End Enum
 
     Friend Enum ReportMethod
@@ -37,6 +38,8 @@ Friend Module RRWizard
                 strSubject = "Error Report"
             Case ReportType.Suggestion
                 strSubject = "Product Suggestion"
+            Case ReportType.Registration
+                strSubject = "Product Registration"
         End Select
 
         Dim Message As New System.Web.Mail.MailMessage
