@@ -4,7 +4,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Answers the modal dialogs that the code under test opens, as a user would: each step acts on
-''' the next modal form shown, and every form handled is noted in Seen (type name, caption, message).
+''' the form shown last, and every form handled is noted in Seen (type name, caption, message).
 ''' </summary>
 Public Module UI
     Private ReadOnly Steps As New Queue(Of Action(Of Form))
@@ -33,7 +33,7 @@ Public Module UI
         End If
         Dim top As Form = Nothing
         For Each f As Form In Application.OpenForms
-            If f.Visible AndAlso f.Modal Then top = f
+            If f.Visible Then top = f
         Next
         If top Is Nothing Then Return
         Dim message = top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)

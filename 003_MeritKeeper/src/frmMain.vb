@@ -40,8 +40,11 @@ Public Class frmMain
         ' Jet returns @@IDENTITY per connection, so this must run on conMerits, the connection the
         ' student adapter inserts through.
         cmdGetIdentity = New OleDb.OleDbCommand("SELECT @@IDENTITY", conMerits)
-        ' Only new students get their key written back. Merit inserts have no such handler.
+        ' New students, merits and predefined merits get their key written back, so they can be
+        ' changed again after a save.
         AddHandler adpStudents.RowUpdated, AddressOf tblStudentsUpdated
+        AddHandler adpMerits.RowUpdated, AddressOf tblStudentsUpdated
+        AddHandler adpPredefinedMerits.RowUpdated, AddressOf tblStudentsUpdated
         LoadStudents()
         If lstStudents.Items.Count > 0 Then
             lstStudents.SelectedIndex = 0
@@ -49,13 +52,13 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' After a student INSERT, reads the AutoNumber just assigned and stores it in the row.
+    ''' After an INSERT, reads the AutoNumber just assigned and stores it in the row's key.
     ''' AcceptChanges then marks the row unchanged so it is not inserted again. Other statements and
     ''' failed or skipped rows are left alone.
     ''' </summary>
     Private Sub tblStudentsUpdated(ByVal sender As Object, ByVal e As System.Data.OleDb.OleDbRowUpdatedEventArgs)
         If e.Status = UpdateStatus.Continue AndAlso e.StatementType = StatementType.Insert Then
-            e.Row("StudentID") = CType(cmdGetIdentity.ExecuteScalar(), Integer)
+            e.Row(e.Row.Table.PrimaryKey(0)) = CType(cmdGetIdentity.ExecuteScalar(), Integer)
             e.Row.AcceptChanges()
         End If
     End Sub
