@@ -87,7 +87,19 @@ Public Class MeritKeeperStartTests
     Public Sub StartupAsksForTheFolderWhenMeritsMdbIsMissingAndStoresIt()
         Using ws As New MeritKeeperWorkspace
             Registry.LocalMachine.OpenSubKey("Software\ZentaDor Software\Merit Keeper", True).SetValue("CurrentDirectory", Path.Combine(ws.Folder, "C:"))
-            Answer(Dialog(Of frmStartupFolder)(Sub(d)
+            Dim browsed As String = Nothing
+            Answer(Dialog(Of frmStartupFolder)(Sub(d) d.btnBrowse.PerformClick()),
+                   Sub(picker)
+                       Dim tree = Find(Of TreeView)(picker, Function(t) True)
+                       tree.SelectedNode = tree.Nodes(0).Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "Personal")
+                       Press("OK")(picker)
+                   End Sub,
+                   Dialog(Of frmStartupFolder)(Sub(d)
+                                                   browsed = d.txtDirectory.Text
+                                                   d.btnOK.PerformClick()
+                                               End Sub),
+                   Press("Retry"),
+                   Dialog(Of frmStartupFolder)(Sub(d)
                                                    d.txtDirectory.Text = ws.Folder
                                                    d.btnOK.PerformClick()
                                                End Sub),
@@ -96,7 +108,9 @@ Public Class MeritKeeperStartTests
                    Press("Exit"))
             Startup.Main()
             Assert.Equal(ws.Folder, Registry.LocalMachine.OpenSubKey("Software\ZentaDor Software\Merit Keeper").GetValue("CurrentDirectory"))
-            Assert.Contains("frmRegistrationWizard", Seen(1))
+            Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.Personal), browsed)
+            Assert.Contains("does not contain the database", Seen(3))
+            Assert.Contains("frmRegistrationWizard", Seen(5))
         End Using
     End Sub
 End Class
