@@ -18,6 +18,7 @@ Public Class MeritKeeperWorkspace
         With Registry.LocalMachine.CreateSubKey("Software\ZentaDor Software\Merit Keeper")
             .SetValue("CurrentDirectory", Folder)
             .SetValue("Version", "1.0.0")
+            .DeleteValue("RegistrationComplete", False)
         End With
     End Sub
 
@@ -36,11 +37,32 @@ Public Class MeritKeeperWorkspace
         End Using
     End Function
 
+    Public Function Student(first As String, last As String) As Long
+        Return CLng(Query("INSERT INTO Students (FirstName, LastName) VALUES ('" & first & "', '" & last & "'); SELECT last_insert_rowid()"))
+    End Function
+
+    Public Sub Merit(student As Long, day As String, reason As String, count As Integer, Optional printed As Boolean = False)
+        Query("INSERT INTO Merits (StudentID, DateIssued, Reason, MeritsIssued, MeritsPrinted) VALUES (" & student & ", '" & day & " 00:00:00', '" & reason & "', " & count & ", " & If(printed, 1, 0) & ")")
+    End Sub
+
     Public Function OpenMain() As frmMain
         Dim f As New frmMain
         f.Show()
         Return f
     End Function
+
+    ''' <summary>
+    ''' A main window left open by a failed test is closed with Exit, or Cancel where a file dialog
+    ''' asks for a backup.
+    ''' </summary>
+    Public Overrides Sub Dispose()
+        Dim leave As Action(Of Form) = Sub(d) Find(Of Button)(d, Function(b) b.Text = "Exit" OrElse b.Text = "Cancel").PerformClick()
+        For Each f In Application.OpenForms.OfType(Of frmMain)().ToList()
+            Answer(leave, leave)
+            f.Close()
+        Next
+        MyBase.Dispose()
+    End Sub
 
     ''' <summary>Closes the main window, answering the exit menu with Exit.</summary>
     Public Sub CloseMain(f As frmMain)
@@ -51,11 +73,11 @@ End Class
 
 Public Class MeritKeeperStartTests
 
-    Private Shared Function Names(f As frmMain) As String
+    Friend Shared Function Names(f As frmMain) As String
         Return String.Join("|", f.lstStudents.Items.Cast(Of Object))
     End Function
 
-    Private Shared Function TypeName(first As String, last As String) As Action(Of Form)
+    Friend Shared Function TypeName(first As String, last As String) As Action(Of Form)
         Return Dialog(Of frmStudentName)(Sub(d)
                                              d.txtFirstName.Text = first
                                              d.txtLastName.Text = last

@@ -84,7 +84,7 @@ Public Class NorleTraTests
                                                   shown = String.Join("|", c.lblUserName.Text, c.lblContact.Text, c.lblSchool.Text, c.lblEmail.Text)
                                                   c.Close()
                                               End Sub))
-            ClickLink(f.lblViewContactInfo)
+            Raise(f.lblViewContactInfo, "OnLinkClicked")
             Assert.Equal("Bob|Ann Lee|Hill School|ann@hill.example", shown)
         End Using
     End Sub

@@ -3,17 +3,21 @@ Imports System.Reflection
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Answers the modal dialogs that the code under test opens, as a user would: each step acts on
-''' the form shown last, and every form handled is noted in Seen (type name, caption, message).
+''' Answers the dialogs that the code under test opens, as a user would: each step acts on the
+''' form shown last of those opened since the steps were given, and every form handled is noted
+''' in Seen (type name, caption, message).
 ''' </summary>
 Public Module UI
     Private ReadOnly Steps As New Queue(Of Action(Of Form))
+    Private ReadOnly Background As New List(Of Form)
     Private WithEvents Clock As New Timer With {.Interval = 100}
     Public ReadOnly Seen As New List(Of String)
 
     Public Sub Answer(ParamArray actions() As Action(Of Form))
         Steps.Clear()
         Seen.Clear()
+        Background.Clear()
+        Background.AddRange(Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible))
         For Each a In actions
             Steps.Enqueue(a)
         Next
@@ -33,7 +37,7 @@ Public Module UI
         End If
         Dim top As Form = Nothing
         For Each f As Form In Application.OpenForms
-            If f.Visible Then top = f
+            If f.Visible AndAlso Not Background.Contains(f) Then top = f
         Next
         If top Is Nothing Then Return
         Dim message = top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -66,9 +70,10 @@ Public Module UI
         Return Nothing
     End Function
 
-    ''' <summary>Follows a link label's first link, as a click on it does.</summary>
-    Public Sub ClickLink(link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    ''' <summary>Raises a control's event as the user's action does, e.g. Raise(list, "OnDoubleClick").</summary>
+    Public Sub Raise(c As Control, handler As String, Optional e As EventArgs = Nothing)
+        If e Is Nothing AndAlso TypeOf c Is LinkLabel Then e = New LinkLabelLinkClickedEventArgs(DirectCast(c, LinkLabel).Links(0))
+        c.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {If(e, EventArgs.Empty)})
     End Sub
 
     ''' <summary>Types a full path into a file dialog and confirms it.</summary>
@@ -113,7 +118,7 @@ Public Class Workspace
         Return File.ReadAllText(Path.Combine(Desktop, "RR_Report.txt"))
     End Function
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             f.Close()
         Next

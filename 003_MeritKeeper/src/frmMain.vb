@@ -23,7 +23,7 @@ Public Class frmMain
     ''' The backup folder is the working directory at the moment the form is built, the same folder
     ''' the relative database path below resolves against.
     ''' </summary>
-    Dim MeritKeeperBackup As New BackupCreator.Backup("Merit Keeper", "Merits.mdb", ".mdb", Directory.GetCurrentDirectory)
+    Dim MeritKeeperBackup As New BackupCreator.Backup("Merit Keeper", "Merits.mdb", "mdb", Directory.GetCurrentDirectory)
 
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This replaces the designer's connection string. Data Source is a bare file name, so
@@ -190,6 +190,8 @@ Public Class frmMain
         ' RestoreBackup is compared against True. Only a successful restore reloads the tables and
         ' the list.
         If MeritKeeperBackup.RestoreBackup() = Restored Then
+            ' Emptied first, so rows that the restored file lacks do not stay behind.
+            datMerits.Clear()
             LoadDataset()
             LoadStudents()
             If lstStudents.Items.Count > 0 Then
@@ -322,12 +324,13 @@ Public Class frmMain
     End Function
 
     ''' <summary>
-    ''' Printed = True deletes printed merits; False deletes unprinted ones.
+    ''' Printed = True deletes printed merits; False deletes unprinted ones. The rows are walked from
+    ''' a copy, since deleting a merit not yet saved removes it from the table.
     ''' </summary>
     Private Sub DeleteMerits(ByVal Printed As Boolean)
         Dim Reason As Boolean = True
         Dim CurrentMeritEntry As DataRow
-        For Each CurrentMeritEntry In tblMerits.Rows
+        For Each CurrentMeritEntry In tblMerits.Select()
             If CurrentMeritEntry.RowState <> DataRowState.Deleted And CurrentMeritEntry.RowState <> DataRowState.Detached Then
                 If Printed = False Then
                     If Not CType(CurrentMeritEntry("MeritsPrinted"), Boolean) Then

@@ -30,9 +30,9 @@ Public Class frmMeritTotals
             rowStudents = uvStudents(intIndex).Row
             lviStudent = New System.Windows.Forms.ListViewItem
 
-            ' Only the exact text "Doe, John" gives surname first. Rows stay sorted by surname
+            ' Only the exact text "Doe, Jane" gives surname first. Rows stay sorted by surname
             ' either way.
-            If StudentDisplay = "Doe, John" Then
+            If StudentDisplay = "Doe, Jane" Then
                 strName = rowStudents("LastName").ToString & _
                             ", " & rowStudents("FirstName").ToString
             Else

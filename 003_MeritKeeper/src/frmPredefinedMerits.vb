@@ -56,6 +56,8 @@ Public Class frmPredefinedMerits
         ' 1, 2 and 3.
         For counter = 0 To CurView.Count - 1
             CurView(counter)("PredefinedOrder") = counter + 1
+            ' Ends the edit the grid may hold open on the row, so the save that follows sees it.
+            CurView(counter).EndEdit()
         Next
     End Sub
 

@@ -92,7 +92,7 @@ Partial Class frmSettings
         'cboStudentDisplay
         '
         Me.cboStudentDisplay.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cboStudentDisplay.Items.AddRange(New Object() {"Campbell, Robert", "Robert Campbell"})
+        Me.cboStudentDisplay.Items.AddRange(New Object() {"Doe, Jane", "Jane Doe"})
         Me.cboStudentDisplay.Location = New System.Drawing.Point(18, 50)
         Me.cboStudentDisplay.Name = "cboStudentDisplay"
         Me.cboStudentDisplay.Size = New System.Drawing.Size(174, 24)

@@ -34,7 +34,7 @@ Public Class frmSettings
             ' CheckedChanged already fires inside InitializeComponent, when the designer checks
             ' the box, before any table is assigned.
             If Not tblSettings Is Nothing Then
-                If CBool(tblSettings.Rows(0)("AutoBackup")) Then
+                If Not CBool(tblSettings.Rows(0)("AskBackup")) Then
                     rdoAutoBackup.Checked = True
                 Else
                     rdoAskBackup.Checked = True
