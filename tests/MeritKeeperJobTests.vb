@@ -349,6 +349,15 @@ Public Class MeritKeeperJobTests
             Answer(ChooseFile(Path.Combine(ws.Folder, "Unasked")), Expect(Of BackupCreator.frmBackupComplete)())
             f.Close()
             Assert.True(File.Exists(Path.Combine(ws.Folder, "Unasked.mdb")))
+
+            ' Without backups only the compaction runs; a leftover Merits2.mdb makes it fail
+            ' harmlessly, with its message.
+            ws.Query("UPDATE Settings SET CreateBackup = 0")
+            File.WriteAllText("Merits2.mdb", "")
+            f = ws.OpenMain()
+            Answer(Press("OK"))
+            f.Close()
+            Assert.StartsWith("MessageBoxForm: Compact Error", Seen.Single())
             Assert.Equal("Zed", ws.Query("SELECT LastName FROM Students"))
         End Using
     End Sub
