@@ -17,8 +17,20 @@ Public Class RegistrationTests
     Public Sub FinishedByEmailSavesWhatNorleTraReadsAndWritesTheDesktopFile()
         Using ws As New Workspace
             Dim reg As New NewRegistration("Merit Keeper")
-            Answer(Fill("Ann Lee", "Hill School", "ann@hill.example", False), Press("OK"))
+            Dim wizard As Form = Nothing
+            Answer(Fill("Ann Lee", "Hill School", "ann@hill.example", False), Sub(box)
+                                                                                   wizard = box.Owner
+                                                                                   Press("OK")(box)
+                                                                               End Sub)
             reg.Register()
+            ' The wizard owns the desktop-file message box. Left undisposed, the box's finalizer lays out
+            ' the finalized wizard and ends the program (this test host swallows finalizer exceptions).
+            Assert.True(wizard.IsDisposed)
+            wizard = Nothing
+            For i = 1 To 3
+                GC.Collect()
+                GC.WaitForPendingFinalizers()
+            Next
             Assert.True(reg.RegistrationComplete)
             Assert.Equal(RRWizard.Result.Finished, reg.WizardResult)
             Assert.Contains("Hill School", ws.Report())

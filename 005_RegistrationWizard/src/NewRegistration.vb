@@ -33,6 +33,7 @@ Public Class NewRegistration
 
         RegType = RR.RegType
         _RegistrationComplete = RR.RegistrationComplete
+        RR.Dispose()
     End Sub
 
 End Class
