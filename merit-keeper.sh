@@ -22,5 +22,11 @@ if [ ! -f "$key/values.xml" ]; then
 XML
 fi
 
+# Mono lists managed processes under the runtime's file name; a copy of the runtime named
+# MeritKeeper lets the program's check for a copy already running find it.
+out="$here/003_MeritKeeper/src/bin/Debug/net48"
+runtime="$(readlink -f "$(command -v mono)")"
+[ "$out/MeritKeeper" -nt "$runtime" ] || cp "$runtime" "$out/MeritKeeper"
+
 cd "$data"
-MONO_IOMAP=all exec mono "$here/003_MeritKeeper/src/bin/Debug/net48/MeritKeeper.exe"
+MONO_IOMAP=all exec "$out/MeritKeeper" "$out/MeritKeeper.exe"
