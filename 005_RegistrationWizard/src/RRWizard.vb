@@ -19,9 +19,11 @@ Friend Module RRWizard
     Friend Const RegistrationFile As String = "C:\RRUserRegistration.xml"
 
     ''' <summary>
-    ''' The saved registration, or one empty row where none has been saved yet.
+    ''' The saved registration, or one empty row where none has been saved yet, shown in the three
+    ''' boxes that both registration forms have.
     ''' </summary>
-    Friend Function LoadRegistration() As DataSet
+    Friend Function LoadRegistration(ByVal txtContactPerson As TextBox, ByVal txtSchoolName As TextBox, _
+                                     ByVal txtEmailAddress As TextBox) As DataSet
         Dim dsRegistration As New DataSet("Registration")
 
         Try
@@ -39,13 +41,25 @@ Friend Module RRWizard
         If dsRegistration.Tables(0).Rows.Count = 0 Then
             dsRegistration.Tables(0).Rows.Add(dsRegistration.Tables(0).NewRow)
         End If
+        With dsRegistration.Tables(0).Rows(0)
+            txtContactPerson.Text = .Item("ContactPerson").ToString
+            txtSchoolName.Text = .Item("SchoolName").ToString
+            txtEmailAddress.Text = .Item("EmailAddress").ToString
+        End With
         Return dsRegistration
     End Function
 
     ''' <summary>
-    ''' Writes the schema with the data, so readers that call ReadXmlSchema first get the columns.
+    ''' Stores the three boxes' text and writes the schema with the data, so readers that call
+    ''' ReadXmlSchema first get the columns.
     ''' </summary>
-    Friend Sub SaveRegistration(ByVal dsRegistration As DataSet)
+    Friend Sub SaveRegistration(ByVal dsRegistration As DataSet, ByVal txtContactPerson As TextBox, _
+                                ByVal txtSchoolName As TextBox, ByVal txtEmailAddress As TextBox)
+        With dsRegistration.Tables(0).Rows(0)
+            .Item("ContactPerson") = txtContactPerson.Text
+            .Item("SchoolName") = txtSchoolName.Text
+            .Item("EmailAddress") = txtEmailAddress.Text
+        End With
         dsRegistration.WriteXml(RegistrationFile, XmlWriteMode.WriteSchema)
     End Sub
 

@@ -22,12 +22,7 @@ Partial Friend Class frmRegistrationWizard
 
     Private Sub frmRegistrationWizard_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        dsRegistration = LoadRegistration()
-        With dsRegistration.Tables(0).Rows(0)
-            txtContactPerson.Text = .Item("ContactPerson").ToString
-            txtSchoolName.Text = .Item("SchoolName").ToString
-            txtEmailAddress.Text = .Item("EmailAddress").ToString
-        End With
+        dsRegistration = LoadRegistration(txtContactPerson, txtSchoolName, txtEmailAddress)
         lblProduct.Text = Product
 
     End Sub
@@ -40,12 +35,7 @@ Partial Friend Class frmRegistrationWizard
             RegType = RegistrationType.RegisterByEmail
         End If
 
-        With dsRegistration.Tables(0).Rows(0)
-            .Item("ContactPerson") = txtContactPerson.Text
-            .Item("SchoolName") = txtSchoolName.Text
-            .Item("EmailAddress") = txtEmailAddress.Text
-        End With
-        SaveRegistration(dsRegistration)
+        SaveRegistration(dsRegistration, txtContactPerson, txtSchoolName, txtEmailAddress)
 
         Dim EmailMessage As String = "PRODUCT REGISTRATION" & vbCrLf & vbCrLf & _
             "Product:  " & Product & vbCrLf & vbCrLf & _

@@ -12,12 +12,7 @@ Partial Friend Class frmUpdateForm
 
     Private Sub frmUpdateForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        dsRegistration = LoadRegistration()
-        With dsRegistration.Tables(0).Rows(0)
-            txtContactPerson.Text = .Item("ContactPerson").ToString
-            txtSchoolName.Text = .Item("SchoolName").ToString
-            txtEmailAddress.Text = .Item("EmailAddress").ToString
-        End With
+        dsRegistration = LoadRegistration(txtContactPerson, txtSchoolName, txtEmailAddress)
 
     End Sub
 
@@ -26,12 +21,7 @@ Partial Friend Class frmUpdateForm
     ''' </summary>
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
-        With dsRegistration.Tables(0).Rows(0)
-            .Item("ContactPerson") = txtContactPerson.Text
-            .Item("SchoolName") = txtSchoolName.Text
-            .Item("EmailAddress") = txtEmailAddress.Text
-        End With
-        SaveRegistration(dsRegistration)
+        SaveRegistration(dsRegistration, txtContactPerson, txtSchoolName, txtEmailAddress)
         Me.Close()
 
     End Sub
