@@ -84,6 +84,7 @@ Public Class MeritKeeperJobTests
             Dim enabled As New List(Of Boolean)
             Answer(Dialog(Of frmEntry)(Sub(d)
                                            enabled.Add(d.btnOK.Enabled)
+                                           d.dtpDateIssued.Value = #3/4/2020#
                                            d.txtReason.Text = "Kind"
                                            enabled.Add(d.btnOK.Enabled)
                                            d.numMerits.Value = 2
@@ -111,6 +112,8 @@ Public Class MeritKeeperJobTests
             Assert.Equal("Very kind=4", Listed(f.lvwMerits.Items))
             ws.CloseMain(f)
             Assert.Equal("Yi Team 3|Zed Very kind 4", ws.Query("SELECT group_concat(LastName || ' ' || Reason || ' ' || MeritsIssued, '|') FROM (SELECT * FROM Merits JOIN Students USING (StudentID) ORDER BY LastName)"))
+            ' The edit kept the year, which the list does not show.
+            Assert.Equal("2020-03-04", ws.Query("SELECT date(DateIssued) FROM Merits WHERE Reason = 'Very kind'"))
         End Using
     End Sub
 
@@ -139,27 +142,40 @@ Public Class MeritKeeperJobTests
     Public Sub PredefinedMeritsAreAddedRenumberedSavedAndIssued()
         Using ws As New MeritKeeperWorkspace
             ws.Student("Al", "Zed")
-            ws.Query("INSERT INTO PredefinedMerits (PredefinedOrder, Reason, MeritsIssued) VALUES (5, 'Homework', 2)")
-            Dim saved = "SELECT group_concat(PredefinedOrder || ' ' || Reason, '|') FROM (SELECT * FROM PredefinedMerits ORDER BY PredefinedOrder)"
             Dim f = ws.OpenMain()
+            ' With no predefined merits yet, the list opens empty.
+            Dim presets As Integer = -1
+            Answer(Dialog(Of frmSelectPredefined)(Sub(d)
+                                                      presets = d.lvwPredefinedMerits.Items.Count
+                                                      d.btnCancel.PerformClick()
+                                                  End Sub))
+            f.btnNewPredefined.PerformClick()
+            Assert.Equal(0, presets)
+            Assert.Equal(0, f.lvwMerits.Items.Count)
+            ws.CloseMain(f)
+
+            ' Three merits sharing one order, as the grid lets a user leave them, are numbered apart.
+            ws.Query("INSERT INTO PredefinedMerits (PredefinedOrder, Reason, MeritsIssued) VALUES (1, 'Homework', 2), (1, 'Tidy', 1), (1, 'Kind', 1)")
+            Dim saved = "SELECT group_concat(PredefinedOrder || ' ' || Reason, '|') FROM (SELECT * FROM PredefinedMerits ORDER BY PredefinedOrder)"
+            f = ws.OpenMain()
             Answer(Dialog(Of frmPredefinedMerits)(Sub(d)
                                                       d.btnNewItem.PerformClick()
                                                       d.bnClose.PerformClick()
                                                   End Sub))
             f.mnuPredefinedMerits.PerformClick()
-            Assert.Equal("1 Homework|2 New Merit", ws.Query(saved))
+            Assert.Equal("1 Homework|2 Tidy|3 Kind|4 New Merit", ws.Query(saved))
 
             ' Moving Homework last renumbers the new item, which needs its key from the first save.
             Answer(Dialog(Of frmPredefinedMerits)(Sub(d)
-                                                      d.dgrdPredefinedMerits(0, 0) = 3
+                                                      d.dgrdPredefinedMerits(0, 0) = 5
                                                       d.dgrdPredefinedMerits.CurrentRowIndex = 1
                                                       d.bnClose.PerformClick()
                                                   End Sub))
             f.mnuPredefinedMerits.PerformClick()
-            Assert.Equal("1 New Merit|2 Homework", ws.Query(saved))
+            Assert.Equal("1 Tidy|2 Kind|3 New Merit|4 Homework", ws.Query(saved))
 
             Answer(Dialog(Of frmSelectPredefined)(Sub(d)
-                                                      d.lvwPredefinedMerits.Items(1).Selected = True
+                                                      d.lvwPredefinedMerits.Items(3).Selected = True
                                                       Raise(d.lvwPredefinedMerits, "OnClick")
                                                   End Sub))
             f.btnNewPredefined.PerformClick()
@@ -224,6 +240,7 @@ Public Class MeritKeeperJobTests
             Dim al = ws.Student("Al", "Zed")
             ws.Merit(al, "2026-01-05", "Kind", 2)
             ws.Merit(al, "2026-01-20", "Tidy", 3, printed:=True)
+            ws.Merit(al, Today.ToString("yyyy-MM-dd"), "Now", 1)
             ws.Merit(ws.Student("Bo", "Yi"), "2026-01-06", "Help", 4)
             Dim f = ws.OpenMain()
             Pick(f, "Zed, Al")
@@ -233,17 +250,18 @@ Public Class MeritKeeperJobTests
                                              d.Close()
                                          End Sub))
             f.mnuAllMerits.PerformClick()
-            Assert.Equal("Kind=2|Tidy=3 total 5", seen)
+            Assert.Equal("Kind=2|Tidy=3|Now=1 total 6", seen)
 
             Answer(Dialog(Of frmViewByDate)(Sub(d)
+                                                seen = Listed(d.lvwMerits.Items) & "; "
                                                 d.calMerits.SelectionRange = New SelectionRange(#1/1/2026#, #1/10/2026#)
-                                                seen = d.calMerits.BoldedDates.Length & " bold, " & Listed(d.lvwMerits.Items)
+                                                seen &= d.calMerits.BoldedDates.Length & " bold, " & Listed(d.lvwMerits.Items)
                                                 d.Close()
                                             End Sub))
             f.mnuMeritsByDate.PerformClick()
-            Assert.Equal("2 bold, Kind=2", seen)
+            Assert.Equal("Now=1; 3 bold, Kind=2", seen)
 
-            Assert.Equal("Yi, Bo=4|Zed, Al=5", Totals(f))
+            Assert.Equal("Yi, Bo=4|Zed, Al=6", Totals(f))
             ws.CloseMain(f)
         End Using
     End Sub
@@ -291,9 +309,14 @@ Public Class MeritKeeperJobTests
             Answer(Press("Yes"))
             f.mnuMarkAsPrinted.PerformClick()
             Assert.Equal(0, f.lvwMerits.Items.Count)
+            ' The delete also writes a new student's new entry, which needs its student saved first.
+            Answer(TypeName("Bo", "Yi"))
+            f.mnuNewStudent.PerformClick()
+            Answer(Entry("Saved", 1))
+            f.btnNewEntry.PerformClick()
             Answer(Press("Yes"))
             f.mnuDeletePrintedMerits.PerformClick()
-            Assert.Equal(0L, ws.Query("SELECT COUNT(*) FROM Merits"))
+            Assert.Equal("Yi Saved", ws.Query("SELECT group_concat(IFNULL(LastName, '?') || ' ' || Reason) FROM Merits LEFT JOIN Students USING (StudentID)"))
 
             Answer(Entry("Fresh", 1))
             f.btnNewEntry.PerformClick()

@@ -13,6 +13,11 @@ Public Module UI
     Private WithEvents Clock As New Timer With {.Interval = 100}
     Public ReadOnly Seen As New List(Of String)
 
+    ''' <summary>An error inside a dialog fails the test that opened it, rather than leaving the dialog open.</summary>
+    Sub New()
+        AddHandler Application.ThreadException, Sub(sender, e) Throw e.Exception
+    End Sub
+
     Public Sub Answer(ParamArray actions() As Action(Of Form))
         Steps.Clear()
         Seen.Clear()

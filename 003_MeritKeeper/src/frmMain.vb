@@ -106,7 +106,8 @@ Public Class frmMain
 
     ''' <summary>
     ''' Points the fields at the typed dataset's tables, then fills them. The connection is opened
-    ''' here explicitly, so Fill leaves it open afterwards; SaveAll closes it.
+    ''' here explicitly for the four fills and closed after them, so the database file is not held
+    ''' open while a backup copies it or a restore replaces it.
     ''' </summary>
     Private Sub LoadDataset()
             With Me.datMerits
@@ -123,6 +124,7 @@ Public Class frmMain
             adpMerits.Fill(tblMerits)
             adpPredefinedMerits.Fill(tblPredefinedMerits)
             adpSettings.Fill(tblSettings)
+            conMerits.Close()
         Catch Exc As Exception
             MessageBox.Show("The Merits program encountered an error:" & ControlChars.Cr & ControlChars.Cr & Exc.ToString, "Access Denied", MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Exclamation)
             ' Any load failure ends the program rather than running with empty tables.
@@ -223,8 +225,7 @@ Public Class frmMain
                         ' The first column holds MeritID at zero width. Edit and delete read it
                         ' back to find the row.
                         CurItem = New ListViewItem(Row("MeritID").ToString)
-                        ' The year is not shown. When this text is read back for editing, CDate
-                        ' fills in the current year.
+                        ' The year is not shown. Editing reads the date from the row itself.
                         CurItem.SubItems.Add(Format(CType(Row("DateIssued"), Date), "MMM dd"))
                         CurItem.SubItems.Add(Row("Reason").ToString)
                         CurItem.SubItems.Add(Row("MeritsIssued").ToString)
@@ -348,8 +349,9 @@ Public Class frmMain
         Next
         If datMerits.HasChanges Then
             ' Update on the whole table also sends any pending merit inserts and edits, not only
-            ' these deletes. HasChanges covers the whole dataset, so student changes alone also
-            ' trigger it.
+            ' these deletes, so new students are inserted first, as in SaveAll. HasChanges covers
+            ' the whole dataset, so student changes alone also trigger it.
+            adpStudents.Update(tblStudents.Select("", "", DataViewRowState.Added))
             adpMerits.Update(tblMerits)
         End If
         ' Clearing the selection first forces SelectedIndexChanged to fire even when index 0 was
@@ -579,7 +581,7 @@ Public Class frmMain
         Dim x As Integer
         With entryform
             .Text = "Edit Merit Entry"
-            .dtpDateIssued.Value = CDate(curitem.SubItems(1).Text)
+            .dtpDateIssued.Value = CDate(curdatarow("DateIssued"))
             .txtReason.Text = curitem.SubItems(2).Text
             .numMerits.Value = CInt(curitem.SubItems(3).Text)
             If .ShowDialog = Windows.Forms.DialogResult.OK Then

@@ -53,11 +53,14 @@ Public Class frmPredefinedMerits
     Private Sub frmPredefinedMerits_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         Dim counter As Integer
         ' Renumbers 1 to n in the view's sorted order, closing gaps, e.g. orders 1, 2 and 5 become
-        ' 1, 2 and 3.
-        For counter = 0 To CurView.Count - 1
-            CurView(counter)("PredefinedOrder") = counter + 1
+        ' 1, 2 and 3. The rows are taken in that order first, since the view re-sorts as each
+        ' order changes.
+        Dim Rows(CurView.Count - 1) As DataRowView
+        CurView.CopyTo(Rows, 0)
+        For counter = 0 To Rows.Length - 1
+            Rows(counter)("PredefinedOrder") = counter + 1
             ' Ends the edit the grid may hold open on the row, so the save that follows sees it.
-            CurView(counter).EndEdit()
+            Rows(counter).EndEdit()
         Next
     End Sub
 

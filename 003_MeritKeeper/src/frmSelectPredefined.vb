@@ -26,8 +26,10 @@ Public Class frmSelectPredefined
             lvwPredefinedMerits.Items.Add(item)
         Next
 
-        ' Needs at least one preset row, or Items(0) has nothing to select.
-        lvwPredefinedMerits.Items.Item(0).Selected = True
+        ' With no preset rows there is nothing to select, and the list opens empty.
+        If lvwPredefinedMerits.Items.Count > 0 Then
+            lvwPredefinedMerits.Items.Item(0).Selected = True
+        End If
     End Sub
 
     ''' <summary>

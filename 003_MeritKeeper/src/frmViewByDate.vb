@@ -28,8 +28,10 @@ Public Class frmViewByDate
         Next
         calMerits.UpdateBoldedDates()
         ' Setting SelectionStart raises DateChanged, which fills the list. Bolding must come first
-        ' to be visible on that first display.
+        ' to be visible on that first display. Where today is already selected no DateChanged is
+        ' raised, so the list is filled here as well.
         calMerits.SelectionStart = Today()
+        calMerits_DateChanged(calMerits, New DateRangeEventArgs(calMerits.SelectionStart, calMerits.SelectionEnd))
     End Sub
 
     Private Sub calMerits_DateChanged(ByVal sender As Object, _
