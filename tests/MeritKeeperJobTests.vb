@@ -373,10 +373,10 @@ Public Class MeritKeeperJobTests
             f.Close()
             Assert.True(File.Exists(Path.Combine(ws.Folder, "Unasked.mdb")))
 
-            ' Without backups only the compaction runs; a leftover Merits2.mdb makes it fail
-            ' harmlessly, with its message.
+            ' Without backups only the compaction runs; a Merits2.mdb that cannot be removed makes
+            ' it fail harmlessly, with its message.
             ws.Query("UPDATE Settings SET CreateBackup = 0")
-            File.WriteAllText("Merits2.mdb", "")
+            Directory.CreateDirectory("Merits2.mdb")
             f = ws.OpenMain()
             Answer(Press("OK"))
             f.Close()

@@ -7,6 +7,9 @@ Friend Module Compact
         Dim jet As New JRO.JetEngine
 
         Try
+            ' A Merits2.mdb left behind by an earlier failed copy is removed first, since the
+            ' compaction cannot write over it.
+            System.IO.File.Delete("Merits2.mdb")
             ' If this fails, Merits.mdb is not touched and only the message below is shown.
             jet.CompactDatabase( _
                 "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=Merits.mdb;" & _
@@ -23,7 +26,8 @@ Friend Module Compact
             '###   file msjro.dll from MS Jet Replication Objects 2.1 Library
             '###   creates wrapper jro.dll (21 kb) for VB to use
             System.IO.File.Copy("Merits2.mdb", "Merits.mdb", True)
-            ' Runs only after the copy succeeds. If the copy throws, Merits2.mdb is left on disk.
+            ' Runs only after the copy succeeds. If the copy throws, Merits2.mdb is left on disk
+            ' until the next compaction.
             System.IO.File.Delete("Merits2.mdb")
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show(

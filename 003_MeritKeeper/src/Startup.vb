@@ -61,6 +61,7 @@ Public Module Startup
             '###   directory (specified in the registry)
             If frmStartup.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                 strTempDirectory = frmStartup.txtDirectory.Text
+                frmStartup.Dispose()
                 If Not System.IO.File.Exists(strTempDirectory & "\Merits.mdb") Then
                     errReply = System.Windows.Forms.MessageBox.Show _
                         ("This directory either does not exist or does not contain " & _
@@ -76,11 +77,11 @@ Public Module Startup
                 Else
                     ' Saved only after Merits.mdb is confirmed there. The folder also becomes the
                     ' working directory, which Compact relies on for its relative file names.
-                    rkRegKey.SetValue("CurrentDirectory", frmStartup.txtDirectory.Text)
+                    rkRegKey.SetValue("CurrentDirectory", strTempDirectory)
                     '###   The next sets the business database current folder to the
                     '###   folder that the user specified as in which the database is
                     '###   located
-                    System.IO.Directory.SetCurrentDirectory(frmStartup.txtDirectory.Text)
+                    System.IO.Directory.SetCurrentDirectory(strTempDirectory)
                     ' A missing value converts to False, so the registration prompt appears until
                     ' the flag is set.
                     If Not CBool(rkRegKey.GetValue("RegistrationComplete")) Then

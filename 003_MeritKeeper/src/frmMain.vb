@@ -127,8 +127,10 @@ Public Class frmMain
             conMerits.Close()
         Catch Exc As Exception
             MessageBox.Show("The Merits program encountered an error:" & ControlChars.Cr & ControlChars.Cr & Exc.ToString, "Access Denied", MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Exclamation)
-            ' Any load failure ends the program rather than running with empty tables.
-            Application.Exit()
+            ' Any load failure ends the program rather than running with empty tables. The form is
+            ' disposed first, so that ending does not finalize it with the message box it owned.
+            Me.Dispose()
+            End
         End Try
     End Sub
 
@@ -233,8 +235,8 @@ Public Class frmMain
                     End If
                 End If
             Next
-            ' The new-entry buttons refuse when exactly ten entries are listed.
-            If lvwMerits.Items.Count = 10 Then
+            ' The new-entry buttons refuse when ten or more entries are listed.
+            If lvwMerits.Items.Count >= 10 Then
                 lblListFull.Show()
             Else
                 lblListFull.Hide()
@@ -430,7 +432,8 @@ Public Class frmMain
                     Else
                         curname = .txtFirstName.Text & " " & .txtLastName.Text
                     End If
-                    If lstStudents.Items.Contains(curname) Then
+                    ' The student's own name, kept unchanged, is no duplicate.
+                    If lstStudents.Items.Contains(curname) And curname <> lstStudents.SelectedItem.ToString Then
                         MessageBox.Show("This name already exists!", "Name Exists", MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
                         Me.mnuRenameStudent.PerformClick()
                     Else
@@ -501,7 +504,7 @@ Public Class frmMain
         If lstStudents.SelectedItems.Count = 0 Then Exit Sub
         ' The displayed count is only filled when one student is selected. A group entry is
         ' therefore never blocked by this check.
-        If lvwMerits.Items.Count <> 10 Then  'Make sure there are not 10 existing entries for student
+        If lvwMerits.Items.Count < 10 Then  'Make sure there are fewer than 10 existing entries for student
             MeritForm = New frmEntry
             With MeritForm 'Set attributes
                 If lstStudents.SelectedItems.Count = 1 Then
@@ -538,7 +541,7 @@ Public Class frmMain
     Private Sub btnNewPredefined_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewPredefined.Click
         Dim MeritForm As frmSelectPredefined
         If lstStudents.SelectedItems.Count = 0 Then Exit Sub
-        If lvwMerits.Items.Count <> 10 Then
+        If lvwMerits.Items.Count < 10 Then
             MeritForm = New frmSelectPredefined
             With MeritForm
                 If lstStudents.SelectedItems.Count = 1 Then
