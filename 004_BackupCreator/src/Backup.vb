@@ -41,6 +41,7 @@ Public Class Backup
 
             frmBackupComplete = New frmBackupComplete
             frmBackupComplete.ShowDialog()
+            frmBackupComplete.Dispose()
 
             Return True
         Else
