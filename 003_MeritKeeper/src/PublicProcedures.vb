@@ -17,7 +17,7 @@ Friend Module PublicProcedures
         End If
     End Sub
 
-    Public Sub SubmitErrorReport(ByVal Author As String)
+    Public Sub SubmitSuggestion(ByVal Author As String)
         Dim rrSugg As New NorleTra.SuggestionReport(
             "Merit Keeper", Author)
         rrSugg.Generate()

@@ -42,9 +42,9 @@ Public Class frmMain
         cmdGetIdentity = New OleDb.OleDbCommand("SELECT @@IDENTITY", conMerits)
         ' New students, merits and predefined merits get their key written back, so they can be
         ' changed again after a save.
-        AddHandler adpStudents.RowUpdated, AddressOf tblStudentsUpdated
-        AddHandler adpMerits.RowUpdated, AddressOf tblStudentsUpdated
-        AddHandler adpPredefinedMerits.RowUpdated, AddressOf tblStudentsUpdated
+        AddHandler adpStudents.RowUpdated, AddressOf adpRowUpdated
+        AddHandler adpMerits.RowUpdated, AddressOf adpRowUpdated
+        AddHandler adpPredefinedMerits.RowUpdated, AddressOf adpRowUpdated
         LoadStudents()
         If lstStudents.Items.Count > 0 Then
             lstStudents.SelectedIndex = 0
@@ -56,7 +56,7 @@ Public Class frmMain
     ''' AcceptChanges then marks the row unchanged so it is not inserted again. Other statements and
     ''' failed or skipped rows are left alone.
     ''' </summary>
-    Private Sub tblStudentsUpdated(ByVal sender As Object, ByVal e As System.Data.OleDb.OleDbRowUpdatedEventArgs)
+    Private Sub adpRowUpdated(ByVal sender As Object, ByVal e As System.Data.OleDb.OleDbRowUpdatedEventArgs)
         If e.Status = UpdateStatus.Continue AndAlso e.StatementType = StatementType.Insert Then
             e.Row(e.Row.Table.PrimaryKey(0)) = CType(cmdGetIdentity.ExecuteScalar(), Integer)
             e.Row.AcceptChanges()
@@ -790,7 +790,7 @@ Public Class frmMain
     End Sub
 
     Private Sub mnuSubmitSuggestion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSubmitSuggestion.Click
-        SubmitErrorReport("")
+        SubmitSuggestion("")
     End Sub
 
     Private Sub mnuSubmitErrorReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSubmitErrorReport.Click

@@ -35,7 +35,7 @@ Public Class frmSelectPredefined
     ''' <summary>
     ''' Runs on any click in the list, so one click on a row returns OK with that row's values.
     ''' </summary>
-    Private Sub btnSelect_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvwPredefinedMerits.Click
+    Private Sub lvwPredefinedMerits_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvwPredefinedMerits.Click
         ' SubItems(0) is the item's own blank text, so the reason is SubItems(1) and the points
         ' are SubItems(2).
         Reason = lvwPredefinedMerits.SelectedItems.Item(0).SubItems(1).Text
