@@ -64,8 +64,6 @@ Friend Class frmErrorReport
     End Sub
 
     Private Sub btnSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubmit.Click
-        Dim bolSuccess As Boolean = True
-
         ' Read back from the controls before WriteEmail so an edited author name goes into the
         ' report.
         Product = lblProduct.Text
@@ -79,7 +77,7 @@ Friend Class frmErrorReport
             'Check that an email can be sent
             If RRWizard.SendInformation(Product, _
                 RRWizard.ReportType.ErrorReport, _
-                EmailMessage) = bolSuccess Then
+                EmailMessage) Then
                 ' The dialog closes only when sending succeeds; otherwise it stays open with the
                 ' entered text.
                 Me.Close()

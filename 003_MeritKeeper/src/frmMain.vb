@@ -190,10 +190,8 @@ Public Class frmMain
     End Sub
 
     Private Sub Restore()
-        Dim Restored As Boolean = True
-        ' RestoreBackup is compared against True. Only a successful restore reloads the tables and
-        ' the list.
-        If MeritKeeperBackup.RestoreBackup() = Restored Then
+        ' Only a successful restore reloads the tables and the list.
+        If MeritKeeperBackup.RestoreBackup() Then
             ' Emptied first, so rows that the restored file lacks do not stay behind.
             datMerits.Clear()
             LoadDataset()
@@ -331,7 +329,6 @@ Public Class frmMain
     ''' a copy, since deleting a merit not yet saved removes it from the table.
     ''' </summary>
     Private Sub DeleteMerits(ByVal Printed As Boolean)
-        Dim Reason As Boolean = True
         Dim CurrentMeritEntry As DataRow
         For Each CurrentMeritEntry In tblMerits.Select()
             If CurrentMeritEntry.RowState <> DataRowState.Deleted And CurrentMeritEntry.RowState <> DataRowState.Detached Then
@@ -340,7 +337,7 @@ Public Class frmMain
                         CurrentMeritEntry.Delete()
                     End If
                 Else
-                    If Printed = Reason Then
+                    If Printed Then
                         If CType(CurrentMeritEntry("MeritsPrinted"), Boolean) Then
                             CurrentMeritEntry.Delete()
                         End If
