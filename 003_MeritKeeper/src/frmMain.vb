@@ -337,10 +337,8 @@ Public Class frmMain
                         CurrentMeritEntry.Delete()
                     End If
                 Else
-                    If Printed Then
-                        If CType(CurrentMeritEntry("MeritsPrinted"), Boolean) Then
-                            CurrentMeritEntry.Delete()
-                        End If
+                    If CType(CurrentMeritEntry("MeritsPrinted"), Boolean) Then
+                        CurrentMeritEntry.Delete()
                     End If
                 End If
 
